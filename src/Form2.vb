@@ -1,0 +1,14 @@
+Partial Friend Class Form2
+    Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+
+        Form1.Show()
+        ' Hide rather than Close, so this form survives for later reuse.
+        Me.Hide()
+
+    End Sub
+End Class
