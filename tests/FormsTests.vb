@@ -3,7 +3,7 @@ Imports Project1.My
 Imports Xunit
 
 Public Class FormsTests
-    ' J1: the entry point runs Form1, and closing it ends the program.
+    ' The entry point runs Form1, and closing it ends the program.
     <Fact>
     Public Sub EntryPointStartsForm1UntilItCloses()
         Dim shown As Boolean
@@ -20,7 +20,7 @@ Public Class FormsTests
         Assert.True(shown)
     End Sub
 
-    ' J2: the first page's button shows the конспект with its code window and pictures.
+    ' The first page's button shows the конспект with its code window and pictures.
     <Fact>
     Public Sub FirstPageOpensKonspekt()
         Dim first = MyProject.Forms.Form1
@@ -36,7 +36,7 @@ Public Class FormsTests
         Assert.NotNull(konspekt.PictureBox1.Image)
     End Sub
 
-    ' J3: "на первую страницу" hides the конспект for reuse and shows Form1 again.
+    ' "на первую страницу" hides the конспект for reuse and shows Form1 again.
     <Fact>
     Public Sub BackToFirstPageKeepsKonspekt()
         Dim first = MyProject.Forms.Form1
